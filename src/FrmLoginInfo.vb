@@ -1,0 +1,37 @@
+Public Class FrmLoginInfo
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
+        ' The bindings copy each edit into My.Settings as it is typed; only this Save stores them
+        ' in the user's settings, so Cancel leaves them unsaved.
+        My.Settings.Save()
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCan.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub ChkProxyUseOK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkProxyUseOK.CheckedChanged
+        ' Proxy fields show only while the proxy box is ticked.
+        If ChkProxyUseOK.Checked Then
+            GpProxy.Visible = True
+        Else
+            GpProxy.Visible = False
+        End If
+    End Sub
+
+    Private Sub FrmLoginInfo_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        Dim obj As New KittingSupportCustomerManegeSystem.CustDB
+
+        Dim ver As String
+
+        ver = obj.GetDataVersion
+
+        TxtVer.Text = "モジュールVer:" & Application.ProductVersion & "  データVer:" & ver
+
+    End Sub
+End Class
