@@ -47,7 +47,8 @@ Public Class FrmLoginInfoTests
     Public Sub VersionLineShowsTheProgramAndDataVersions()
         Using frm As New FrmLoginInfo
             frm.Show()
-            Assert.Equal("モジュールVer:" & Application.ProductVersion & "  データVer:2026.12.01", frm.TxtVer.Text)
+            Dim programVersion As String = GetType(FrmLoginInfo).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute).InformationalVersion
+            Assert.Equal("モジュールVer:" & programVersion & "  データVer:2026.12.01", frm.TxtVer.Text)
         End Using
     End Sub
 
