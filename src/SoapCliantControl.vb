@@ -19,6 +19,9 @@ Public Class SoapCliantControl
     'ログインします
     Public Function Login() As Boolean
         Try
+            If My.Settings.PROXYUse Then
+                System.Net.WebRequest.DefaultWebProxy.Credentials = New System.Net.NetworkCredential(My.Settings.PROXYID, My.Settings.PROXYPWD)
+            End If
             Dim result As sForce.LoginResult = NewClient(My.Settings.URL).login(Nothing, Nothing, My.Settings.ID, My.Settings.PWD)
             client = NewClient(result.serverUrl)
             session = New sForce.SessionHeader With {.sessionId = result.sessionId}
@@ -36,9 +39,6 @@ Public Class SoapCliantControl
         End If
         binding.MaxReceivedMessageSize = Integer.MaxValue
         binding.UseDefaultWebProxy = My.Settings.PROXYUse
-        If My.Settings.PROXYUse Then
-            System.Net.WebRequest.DefaultWebProxy.Credentials = New System.Net.NetworkCredential(My.Settings.PROXYID, My.Settings.PROXYPWD)
-        End If
         Return New sForce.SoapClient(binding, New System.ServiceModel.EndpointAddress(url))
     End Function
 
