@@ -260,6 +260,10 @@ Public Class FrmKarty
                 dr = dv.Row
                 If id = dr("id") Then Exit For
             Next
+            ' Mono puts only the first row into edit when the bindings start. The row reached here
+            ' is put into edit too, so a value the bindings write back waits in its proposed
+            ' version, as on .NET, and leaves its RowState as it was.
+            CType(bm.Current, DataRowView).BeginEdit()
         Else
 
         End If
