@@ -18,9 +18,9 @@ Public Class FrmKarty
         dv = BindingContext(sDtKart).Current
         dr = dv.Row
 
-        ' A row that is not Unchanged, or holds an edit not yet ended, prompts. Answering No leaves
-        ' DialogResult unset, so the dialog stays open.
-        If Not dr.RowState = DataRowState.Unchanged OrElse dr.HasVersion(DataRowVersion.Proposed) Then
+        ' Only a row that is not Unchanged prompts. Answering No leaves DialogResult unset, so the
+        ' dialog stays open.
+        If Not dr.RowState = DataRowState.Unchanged Then
             '編集を破棄
             If MessageBox.Show("案件が更新されています。破棄しますか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 BindingContext(sDtKart).CancelCurrentEdit()

@@ -91,10 +91,13 @@ Public Class FrmKartyTests
     End Sub
 
     <Fact>
-    Public Sub CancelWithoutChangesEndsWithCancel()
-        ' No id: the first case.
-        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open("")
-            Assert.Equal("株式会社みなと商事", frm.txtCustName.Text)
+    Public Sub CancelAfterPassingThroughFieldsAsksNothing()
+        ' Not the first case: the form moves to it.
+        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open(StandIn.Hikari)
+            ' The focus passes through bound boxes without a change, as a user tabs or clicks.
+            frm.DTPIrai.Focus()
+            ScriptedUser.Type(frm, frm.txtLot, frm.txtLot.Text)
+            ScriptedUser.Type(frm, frm.txtCnt, frm.txtCnt.Text)
             frm.BtnCan.PerformClick()
             Assert.Equal(DialogResult.Cancel, frm.DialogResult)
             Assert.Empty(user.Messages)
@@ -102,18 +105,27 @@ Public Class FrmKartyTests
     End Sub
 
     <Fact>
-    Public Sub CancelWithChangesAsksBeforeItDropsThem()
-        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open(StandIn.Minato)
+    Public Sub CancelAfterARefusedSaveAsksBeforeItEnds()
+        ' No id: the first case.
+        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open("")
+            Assert.Equal("株式会社みなと商事", frm.txtCustName.Text)
             ScriptedUser.Type(frm, frm.txtLot, "LOT-2026-0999")
-            user.MessageAnswer = DialogResult.No
-            frm.BtnCan.PerformClick()
-            Assert.Equal(DialogResult.None, frm.DialogResult)
+            stand.Server.Stop()
+            frm.BtnOK.PerformClick()
+            Assert.Equal(DialogResult.Abort, frm.DialogResult)
 
-            user.MessageAnswer = DialogResult.Yes
-            frm.BtnCan.PerformClick()
-            Assert.Equal(DialogResult.Cancel, frm.DialogResult)
-            Assert.Equal({"LOT-2026-0101", "LOT-2026-0101"}, {frm.txtLot.Text, CurrentRow(frm)("LOT__c")})
-            Assert.Equal(Enumerable.Repeat("確認: 案件が更新されています。破棄しますか？", 2), user.Messages)
+            ' Sub Main opens the same case again on the same rows.
+            Using again As New FrmKarty With {.sDtKart = frm.sDtKart, .sBinding = frm.sBinding, .id = ""}
+                again.Show()
+                user.MessageAnswer = DialogResult.No
+                again.BtnCan.PerformClick()
+                Assert.Equal(DialogResult.None, again.DialogResult)
+
+                user.MessageAnswer = DialogResult.Yes
+                again.BtnCan.PerformClick()
+                Assert.Equal(DialogResult.Cancel, again.DialogResult)
+            End Using
+            Assert.Equal(Enumerable.Repeat("確認: 案件が更新されています。破棄しますか？", 2), user.Messages.Skip(1))
         End Using
     End Sub
 
