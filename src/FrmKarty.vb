@@ -18,9 +18,10 @@ Public Class FrmKarty
         dv = BindingContext(sDtKart).Current
         dr = dv.Row
 
-        ' Only a row that is not Unchanged prompts. Answering No leaves DialogResult unset, so the
-        ' dialog stays open.
-        If Not dr.RowState = DataRowState.Unchanged Then
+        ' A row that is not Unchanged prompts, and so does an edit not yet ended that holds a value
+        ' other than the row's own (the bindings write back unchanged values too, and "" for an
+        ' empty field). Answering No leaves DialogResult unset, so the dialog stays open.
+        If Not dr.RowState = DataRowState.Unchanged OrElse (dr.HasVersion(DataRowVersion.Proposed) AndAlso sDtKart.Columns.Cast(Of DataColumn).Any(Function(c) Not dr(c, DataRowVersion.Proposed).ToString = dr(c, DataRowVersion.Current).ToString)) Then
             '編集を破棄
             If MessageBox.Show("案件が更新されています。破棄しますか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 BindingContext(sDtKart).CancelCurrentEdit()

@@ -92,15 +92,31 @@ Public Class FrmKartyTests
 
     <Fact>
     Public Sub CancelAfterPassingThroughFieldsAsksNothing()
-        ' Not the first case: the form moves to it.
-        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open(StandIn.Hikari)
+        ' Not the first case: the form moves to it. Its memo is empty, which the box writes back as "".
+        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open(StandIn.Hikari, Sub(cases)
+                                                                                   cases.Rows(1)("memo__c") = DBNull.Value
+                                                                                   cases.AcceptChanges()
+                                                                               End Sub)
             ' The focus passes through bound boxes without a change, as a user tabs or clicks.
             frm.DTPIrai.Focus()
             ScriptedUser.Type(frm, frm.txtLot, frm.txtLot.Text)
             ScriptedUser.Type(frm, frm.txtCnt, frm.txtCnt.Text)
+            ScriptedUser.Type(frm, frm.TxtMemo, "")
             frm.BtnCan.PerformClick()
             Assert.Equal(DialogResult.Cancel, frm.DialogResult)
             Assert.Empty(user.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelAfterATypedChangeAsksAndYesDropsIt()
+        Using stand As New StandIn, user As New ScriptedUser, frm As FrmKarty = Open(StandIn.Hikari)
+            ScriptedUser.Type(frm, frm.txtCnt, "121")
+            user.MessageAnswer = DialogResult.Yes
+            frm.BtnCan.PerformClick()
+            Assert.Equal(DialogResult.Cancel, frm.DialogResult)
+            Assert.Equal({"確認: 案件が更新されています。破棄しますか？"}, user.Messages)
+            Assert.Equal({"120", "False"}, {CurrentRow(frm)("Cnt__c").ToString, CurrentRow(frm).HasVersion(DataRowVersion.Proposed).ToString})
         End Using
     End Sub
 
