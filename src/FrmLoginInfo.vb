@@ -2,7 +2,7 @@ Public Class FrmLoginInfo
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' The bindings copy each edit into My.Settings as it is typed; only this Save stores them
-        ' in the user's settings, so Cancel leaves them unsaved.
+        ' in the user's settings, and Cancel reloads the stored ones.
         My.Settings.Save()
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -11,6 +11,7 @@ Public Class FrmLoginInfo
 
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCan.Click
+        My.Settings.Reload()
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub

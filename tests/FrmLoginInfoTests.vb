@@ -21,6 +21,8 @@ Public Class FrmLoginInfoTests
             frm.BtnCan.PerformClick()
             Assert.Equal(DialogResult.Cancel, frm.DialogResult)
         End Using
+        ' Cancel puts the stored values back in use.
+        Assert.Equal({"saved@example.com", "True"}, {StandIn.Settings.ID, StandIn.Settings.PROXYUse.ToString})
 
         ' What the next start reads.
         StandIn.Settings.Reload()
