@@ -44,11 +44,9 @@ Public Class FrmKarty
         ' Pushes values still held in the controls into the row. Without this, the field being
         ' edited would not reach Save.
         BindingContext(sDtKart).EndCurrentEdit()
-        Dim _res As String
-        _res = Common.Save(sDtKart, sBinding)
         ' An empty result from Save counts as failure. The row keeps its changes and the caller
         ' gets Abort.
-        If Not _res = "" Then
+        If Not Common.Save(sDtKart, sBinding) = "" Then
             ' Marks the rows Unchanged, so the cancel check no longer treats them as edited.
             sDtKart.AcceptChanges()
         Else

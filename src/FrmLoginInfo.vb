@@ -26,13 +26,9 @@ Public Class FrmLoginInfo
     End Sub
 
     Private Sub FrmLoginInfo_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        Dim obj As New KittingSupportCustomerManegeSystem.CustDB
+        Dim DB As New CustDB
 
-        Dim ver As String
-
-        ver = obj.GetDataVersion
-
-        TxtVer.Text = "モジュールVer:" & Application.ProductVersion & "  データVer:" & ver
+        TxtVer.Text = "モジュールVer:" & Application.ProductVersion & "  データVer:" & DB.GetDataVersion
 
     End Sub
 End Class
