@@ -8,6 +8,8 @@ Module Common
     ''' argument (the first case when none). A failed save (Abort) opens the same case again.
     ''' </summary>
     Public Sub Main(ByVal args() As String)
+        ' Mono's WCF reads a long answer on the context current at the call, which this blocked thread would own.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         If Not My.Forms.FrmLoginInfo.ShowDialog() = DialogResult.OK Then Exit Sub
 
         Dim sBinding As New SoapCliantControl
